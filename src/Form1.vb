@@ -1,0 +1,7 @@
+Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        Me.BackgroundImage = My.Resources.CalculatorBackgroundBlack
+    End Sub
+End Class
