@@ -1,10 +1,8 @@
 Public Class ResourcesTests
 
-    Private Shared ReadOnly ResourcesModule As Type = GetType(Global.My.Resources.Resources)
-
     <Fact>
     Public Sub EveryImageAndTheClickSoundLoad()
-        Dim images = ResourcesModule.GetProperties(BindingFlags.Static Or BindingFlags.NonPublic).
+        Dim images = GetType(Global.My.Resources.Resources).GetProperties(BindingFlags.Static Or BindingFlags.NonPublic).
             Where(Function(p) p.PropertyType Is GetType(Bitmap)).ToList()
         Assert.Equal(67, images.Count)
         For Each image In images
