@@ -5,7 +5,7 @@ Public Class MainFormTests
         Dim app = Global.My.Application
         Dim framework = GetType(WindowsFormsApplicationBase)
         framework.GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
-        Using form = CType(framework.GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app), Global.Form1)
+        Using form = CType(framework.GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app), Global.CalculatorForm)
             Assert.IsType(Of Bitmap)(form.BackgroundImage)
         End Using
     End Sub

@@ -1,4 +1,4 @@
-Public Class Form1
+Public Class CalculatorForm
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
